@@ -19,7 +19,7 @@ Partial Public Class Form1
         ' Round goes to the nearest whole number, so 7.49 shows 7 and 7.51 shows 8.
         lbl3.Text = Math.Round(7.49)
         lbl4.Text = Math.Round(7.51)
-        lbl5.Text = Math.Floor(7.10)
+        lbl5.Text = Math.Floor(7.01)
         lbl6.Text = Math.Floor(7.99)
         lbl7.Text = Math.Min(1, 2)
         lbl8.Text = Math.Max(1, 2)
